@@ -39,6 +39,8 @@ Public Class Finder
         Call aktfinderbox()
     End Sub
     '-------------------Finder-----------------------------
+    ' The list in entry order, kept while it is sorted alphabetically.
+    Private Eintragsfolge As Object()
     Public Sub aktfinderbox()
         ' The note is added only while the list is empty, so repeated refreshes never add it
         ' twice.
@@ -46,8 +48,14 @@ Public Class Finder
             Finderbox.Items.Add("Keine ergebnisse gefunden!")
         End If
         If Zeit.Checked = True Then
-            Finderbox.Sorted = False
+            If Finderbox.Sorted = True Then
+                ' Turning Sorted off keeps the sorted order, so the entry order is put back.
+                Finderbox.Sorted = False
+                Finderbox.Items.Clear()
+                Finderbox.Items.AddRange(Eintragsfolge)
+            End If
         Else
+            If Finderbox.Sorted = False Then Eintragsfolge = Finderbox.Items.Cast(Of Object).ToArray()
             Finderbox.Sorted = True
         End If
     End Sub

@@ -181,13 +181,15 @@ Public Class Form1
 
     Sub finden(ByVal Essensart As String, ByVal kochzeit As String)
         Try
-            ' The list is cleared before reading, so repeated searches do not pile up results.
+            ' The list is cleared before reading, so repeated searches do not pile up results. It is
+            ' filled in entry order and sorted afterwards by aktfinderbox.
+            Finder.Finderbox.Sorted = False
             Finder.Finderbox.Items.Clear()
             Using reader As StreamReader = File.OpenText(My.Settings.Pfad)
                 While reader.Peek() >= 0
 
                     ' Each record is name~type~time. A line with fewer than three fields throws,
-                    ' which ends the search without showing Finder. No field may contain '~'.
+                    ' which ends the search with an error message. No field may contain '~'.
                     Dim lines = reader.ReadLine().Split("~"c)
 
                     Dim Essensartauslesen = lines(1)
@@ -198,9 +200,10 @@ Public Class Form1
                     eintragenwithcheck(Essensart, kochzeit, Essensartauslesen, kochzeitauslesen, nameauslesen)
                 End While
             End Using
+            Finder.aktfinderbox()
             Finder.Show()
         Catch ex As Exception
-
+            MsgBox("Fehler beim suchen: " & ex.Message, 16, "Fehler")
         End Try
     End Sub
 

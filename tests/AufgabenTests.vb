@@ -87,11 +87,20 @@ Public Class AufgabenTests
         Ui.Ausfuehren(
             Sub(pfad)
                 Speisen(pfad)
-                Ui.Hauptfenster().Button12.PerformClick()
+                Dim haupt = Ui.Hauptfenster()
+                haupt.Button12.PerformClick()
                 Dim ergebnisse = Ui.Ergebnisse()
                 Assert.Equal({"Schnitzel", "Salat", "Braten"}, Ui.Eintraege(ergebnisse.Finderbox))
                 ergebnisse.Alphabet.Checked = True
                 Assert.Equal({"Braten", "Salat", "Schnitzel"}, Ui.Eintraege(ergebnisse.Finderbox))
+                ergebnisse.Zeit.Checked = True
+                Assert.Equal({"Schnitzel", "Salat", "Braten"}, Ui.Eintraege(ergebnisse.Finderbox))
+                ergebnisse.Alphabet.Checked = True
+                haupt.Essensartcb.Text = "Fleisch"
+                haupt.Button12.PerformClick()
+                Assert.Equal({"Braten", "Schnitzel"}, Ui.Eintraege(ergebnisse.Finderbox))
+                ergebnisse.Zeit.Checked = True
+                Assert.Equal({"Schnitzel", "Braten"}, Ui.Eintraege(ergebnisse.Finderbox))
             End Sub)
     End Sub
 

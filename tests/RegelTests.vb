@@ -74,16 +74,16 @@ Public Class RegelTests
         Ui.Ausfuehren(
             Sub(pfad)
                 Dim haupt = Ui.Hauptfenster()
-                haupt.Button12.PerformClick()
-                Assert.False(Ui.Ergebnisse().Visible)
-                Directory.CreateDirectory(pfad)
-                haupt.Eintragencheck.Checked = True
-                haupt.Namebox.Text = "Gulasch"
-                haupt.Essensartcb.Text = "Fleisch"
-                haupt.Kochzeitcb.Text = "1 Stunde"
                 Using boxen As New Dialoge()
                     haupt.Button12.PerformClick()
-                    Assert.Equal({"Fehler"}, boxen.Titel)
+                    Assert.False(Ui.Ergebnisse().Visible)
+                    Directory.CreateDirectory(pfad)
+                    haupt.Eintragencheck.Checked = True
+                    haupt.Namebox.Text = "Gulasch"
+                    haupt.Essensartcb.Text = "Fleisch"
+                    haupt.Kochzeitcb.Text = "1 Stunde"
+                    haupt.Button12.PerformClick()
+                    Assert.Equal({"Fehler", "Fehler"}, boxen.Titel)
                 End Using
             End Sub)
     End Sub
