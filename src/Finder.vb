@@ -2,8 +2,8 @@ Public Class Finder
     '--------------------------------------
     ' Move Borderless Window
     '--------------------------------------
-    Public Const WM_NCLBUTTONDOWN As Integer = &HA1S
-    Public Const HT_CAPTION As Integer = &H2S
+    Public Const WM_NCLBUTTONDOWN As Integer = &HA1
+    Public Const HT_CAPTION As Integer = &H2
 
     Private Declare Function SendMessage Lib "user32.dll" Alias "SendMessageA" (ByVal hwnd As Integer, ByVal wMsg As Integer, ByVal wParam As Integer,
                                         ByVal lParam As Integer) As Integer

@@ -160,9 +160,9 @@ Public Class Form1
                 datei.WriteLine(Neueliste)
             End Using
 
-            MsgBox("Eintragen erfolgreich", 64, "Erfolg")
+            MsgBox("Eintragen erfolgreich", MsgBoxStyle.Information, "Erfolg")
         Catch ex As Exception
-            MsgBox("Fehler beim eintragen: " & ex.Message, 16, "Fehler")
+            MsgBox("Fehler beim eintragen: " & ex.Message, MsgBoxStyle.Critical, "Fehler")
         End Try
     End Sub
     '<-------------------------------------------------------------->
@@ -203,7 +203,7 @@ Public Class Form1
             Finder.aktfinderbox()
             Finder.Show()
         Catch ex As Exception
-            MsgBox("Fehler beim suchen: " & ex.Message, 16, "Fehler")
+            MsgBox("Fehler beim suchen: " & ex.Message, MsgBoxStyle.Critical, "Fehler")
         End Try
     End Sub
 
@@ -273,13 +273,13 @@ Public Class Form1
         ' keep their endings. Only the search caption may end in "Finden".
         If Button12.Text Like "*Finden" Then
             If checkhide() = False Then
-                MsgBox("Bitte gebe einen namen ein!", 48, "Felder fehlen")
+                MsgBox("Bitte gebe einen namen ein!", MsgBoxStyle.Exclamation, "Felder fehlen")
             Else
                 finden(Essensartcb.Text, Kochzeitcb.Text)
             End If
         Else
             If checkeintraghide() = False Then
-                MsgBox("Bitte fülle alle Felder aus!", 48, "Felder fehlen")
+                MsgBox("Bitte fülle alle Felder aus!", MsgBoxStyle.Exclamation, "Felder fehlen")
             Else
                 Listeintragen()
             End If
@@ -302,7 +302,7 @@ Public Class Form1
         ' "D:\Essen/Data.txt". An empty entry or Cancel keeps the old path.
         My.Settings.Pfad = Pfad & "/Data.txt"
 
-        MsgBox("Pfad wurde geändert", 64, "Pfad geändert")
+        MsgBox("Pfad wurde geändert", MsgBoxStyle.Information, "Pfad geändert")
 
     End Sub
 
