@@ -101,7 +101,7 @@ Public Class Form1
 
     '<-------------------------------------------------------------->
 
-    Sub Textrest()
+    Sub Textreset()
 
         ' Puts the placeholder texts back into empty fields. The checks elsewhere treat a
         ' placeholder and an empty field alike as "not set".
@@ -126,7 +126,7 @@ Public Class Form1
     End Sub
     Private Sub Panel2_MouseEnter(sender As Object, e As EventArgs) Handles Panel2.MouseEnter
         ' Moving the mouse into Panel2 puts the placeholders back.
-        Textrest()
+        Textreset()
     End Sub
 
     '<-------------------------------------------------------------->
@@ -190,11 +190,11 @@ Public Class Form1
 
                     ' Each record is name~type~time. A line with fewer than three fields throws,
                     ' which ends the search with an error message. No field may contain '~'.
-                    Dim lines = reader.ReadLine().Split("~"c)
+                    Dim felder = reader.ReadLine().Split("~"c)
 
-                    Dim Essensartauslesen = lines(1)
-                    Dim kochzeitauslesen = lines(2)
-                    Dim nameauslesen = lines(0)
+                    Dim Essensartauslesen = felder(1)
+                    Dim kochzeitauslesen = felder(2)
+                    Dim nameauslesen = felder(0)
 
 
                     eintragenwithcheck(Essensart, kochzeit, Essensartauslesen, kochzeitauslesen, nameauslesen)

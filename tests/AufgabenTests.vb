@@ -1,4 +1,4 @@
-' One test a job, each through the forms and handlers as the program joins them.
+' One test for each task of the program, through the forms and handlers as the program joins them.
 Public Class AufgabenTests
 
     Private Shared Sub Speisen(pfad As String)

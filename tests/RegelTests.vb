@@ -1,4 +1,4 @@
-' The rules the jobs rest on, and their error paths.
+' The rules the tasks rest on, and their error paths.
 Public Class RegelTests
 
     <Fact>
